@@ -75,7 +75,7 @@ Next"
     Sub Reload() Handles tbPath.TextChanged, tbIcon.TextChanged, tbIconNo.TextChanged
         ' Rebinding on every call picks up shortcuts added or removed outside this program. The
         ' code treats each item's text as the bare file name, e.g. "Music.lnk".
-        lbCurrentlyPinnedItems.DataSource = New IO.DirectoryInfo(D).GetFileSystemInfos("*.lnk")
+        lbCurrentlyPinnedItems.DataSource = Array.ConvertAll(New IO.DirectoryInfo(D).GetFileSystemInfos("*.lnk"), Function(Item) Item.Name)
         If lbCurrentlyPinnedItems.Items.Count = 0 Then
             bUnpinItem.Enabled = False
         Else

@@ -1,0 +1,13 @@
+Public Class StartTests
+    Inherits Windows
+
+    <Fact>
+    Public Sub StartListsTheTaskbarAndCreatesTheProgramFolder()
+        File.WriteAllText(Path.Combine(D, "Notes.lnk"), "")
+        Open()
+        Assert.True(Directory.Exists(PD))
+        Assert.Equal({"Notes.lnk"}, Listed())
+        Assert.Equal(33, Find(Of GroupBox)("gbAddPreDefinedFolders").Controls.OfType(Of CheckBox)().Count(Function(Box) Not Box.Checked))
+        Assert.NotNull(Find(Of PictureBox)("pbDev").Image)
+    End Sub
+End Class

@@ -1,0 +1,40 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test gets a fresh %windir% and %AppData% with the taskbar's folder, as Windows has them,
+''' and opens the real form Main there.
+''' </summary>
+Public MustInherit Class Windows
+    Implements IDisposable
+    Protected ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "w7tip-" & Guid.NewGuid().ToString("N"))
+    ''' <summary>The taskbar's folder.</summary>
+    Protected ReadOnly D As String = Path.Combine(Root, "AppData", "Microsoft", "Internet Explorer", "Quick Launch", "User Pinned", "TaskBar")
+    ''' <summary>The program's own folder.</summary>
+    Protected ReadOnly PD As String = Path.Combine(Root, "Windows", "W7TIP")
+    Protected Form As Main
+
+    Protected Sub New()
+        Directory.CreateDirectory(D)
+        Environment.SetEnvironmentVariable("windir", Path.Combine(Root, "Windows"))
+        Environment.SetEnvironmentVariable("AppData", Path.Combine(Root, "AppData"))
+    End Sub
+
+    Protected Sub Open()
+        Form = New Main()
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Protected Function Find(Of T As Control)(ByVal Name As String) As T
+        Return CType(Form.Controls.Find(Name, True)(0), T)
+    End Function
+
+    Protected Function Listed() As String()
+        Return Find(Of ListBox)("lbCurrentlyPinnedItems").Items.Cast(Of Object)().Select(Function(Item) Item.ToString()).ToArray()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Form IsNot Nothing Then Form.Dispose()
+        Directory.Delete(Root, True)
+    End Sub
+End Class
