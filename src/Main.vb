@@ -56,7 +56,7 @@ Next"
         ' Process.Start returns as soon as the script is launched. The sleep gives it time to
         ' finish before Reload reads D; if it takes longer, the list stays stale until the next
         ' Reload.
-        Process.Start(PD & "Pin-" & Name & ".vbs")
+        Process.Start("wscript.exe", """" & PD & "Pin-" & Name & ".vbs""")
         System.Threading.Thread.Sleep(1000)
         Reload()
     End Sub
@@ -64,7 +64,7 @@ Next"
         ' Unpinning runs the verb on the shortcut in D, the taskbar's copy, while pinning runs it
         ' on the one in PD. The files in PD are not removed here.
         My.Computer.FileSystem.WriteAllText(PD & "UnPin-" & Name & ".vbs", String.Format(Script, Me.D, Name, "Unpin from Taskbar"), False, System.Text.Encoding.ASCII)
-        Process.Start(PD & "UnPin-" & Name & ".vbs")
+        Process.Start("wscript.exe", """" & PD & "UnPin-" & Name & ".vbs""")
         System.Threading.Thread.Sleep(1000)
         Reload()
     End Sub

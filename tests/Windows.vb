@@ -33,6 +33,31 @@ Public MustInherit Class Windows
         Return Find(Of ListBox)("lbCurrentlyPinnedItems").Items.Cast(Of Object)().Select(Function(Item) Item.ToString()).ToArray()
     End Function
 
+    ''' <summary>
+    ''' Answers the dialogs that Action opens, as a user would: the name prompt with Name, and each
+    ''' message box by closing it. Returns the captions of the message boxes.
+    ''' </summary>
+    Protected Function Answering(ByVal Name As String, ByVal Action As Action) As List(Of String)
+        Dim Messages As New List(Of String)
+        Using Timer As New Timer With {.Interval = 200}
+            AddHandler Timer.Tick, Sub()
+                                       For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(Open) Open IsNot Form).ToArray()
+                                           Dim Boxes = Dialog.Controls.OfType(Of TextBox)()
+                                           If Boxes.Any() Then
+                                               Boxes.First().Text = Name
+                                               CType(Dialog.AcceptButton, Button).PerformClick()
+                                           Else
+                                               Messages.Add(Dialog.Text)
+                                               Dialog.Close()
+                                           End If
+                                       Next
+                                   End Sub
+            Timer.Start()
+            Action()
+        End Using
+        Return Messages
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Form IsNot Nothing Then Form.Dispose()
         Directory.Delete(Root, True)
