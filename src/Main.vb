@@ -581,9 +581,9 @@ Next"
     End Sub
     Private Sub lbCurrentlyPinnedItems_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbCurrentlyPinnedItems.MouseDoubleClick
         ' Opens the pinned shortcut itself from D by its file name.
-        Process.Start(D & lbCurrentlyPinnedItems.SelectedItem.ToString())
+        Process.Start("explorer.exe", """" & D & lbCurrentlyPinnedItems.SelectedItem.ToString() & """")
     End Sub
     Private Sub lllDev_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lllDev.LinkClicked
-        Process.Start("http://www.lantevan.com/")
+        Process.Start("explorer.exe", "http://www.lantevan.com/")
     End Sub
 End Class
