@@ -30,9 +30,7 @@ Public Class PinTests
     <Fact>
     Public Sub AddItemPinsTheTypedPathAndIconUnderTheTypedName()
         Open()
-        Find(Of TextBox)("tbPath").Text = Root
-        Find(Of TextBox)("tbIcon").Text = "C:\Icons\work.ico"
-        Find(Of TextBox)("tbIconNo").Text = "7"
+        Fill(Root, "C:\Icons\work.ico", "7")
         Assert.Empty(Answering("Work", AddressOf Find(Of Button)("bAddItem").PerformClick))
         Assert.Equal({"Work.lnk"}, Listed())
         Assert.Equal({"Arguments=""" & Root & """", "IconLocation=C:\Icons\work.ico,7"}, Shortcut("Work").Skip(1))
@@ -42,9 +40,7 @@ Public Class PinTests
     Public Sub AddItemRefusesAnEmptyNameAndOneAlreadyPinned()
         File.WriteAllText(Path.Combine(D, "Work.lnk"), "pinned before")
         Open()
-        Find(Of TextBox)("tbPath").Text = Root
-        Find(Of TextBox)("tbIcon").Text = "shell32.dll"
-        Find(Of TextBox)("tbIconNo").Text = "3"
+        Fill(Root, "shell32.dll", "3")
         Assert.Equal({"Error!"}, Answering("", AddressOf Find(Of Button)("bAddItem").PerformClick))
         Assert.Equal({"Error!"}, Answering("Work", AddressOf Find(Of Button)("bAddItem").PerformClick))
         Assert.Equal({"Work.lnk"}, Listed())
@@ -69,10 +65,9 @@ Public Class PinTests
     Public Sub IconNumberTakesDigitsAndBackspaceOnly()
         Open()
         Dim Number = Find(Of TextBox)("tbIconNo")
-        Dim OnKeyPress = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each Key In {"0"c, "9"c, ChrW(8), "a"c, "/"c, ":"c, " "c}
             Dim Press As New KeyPressEventArgs(Key)
-            OnKeyPress.Invoke(Number, {Press})
+            Raise(Number, "OnKeyPress", Press)
             Assert.Equal(Not (Char.IsDigit(Key) Or Key = ChrW(8)), Press.Handled)
         Next
     End Sub

@@ -29,6 +29,20 @@ Public MustInherit Class Windows
         Return CType(Form.Controls.Find(Name, True)(0), T)
     End Function
 
+    ''' <summary>Fills the custom item's Path, Icon and icon number.</summary>
+    Protected Sub Fill(ByVal ItemPath As String, ByVal Icon As String, ByVal Number As String)
+        Find(Of TextBox)("tbPath").Text = ItemPath
+        Find(Of TextBox)("tbIcon").Text = Icon
+        Find(Of TextBox)("tbIconNo").Text = Number
+    End Sub
+
+    ''' <summary>
+    ''' Raises a protected On... event method of a control, as the user's mouse or keyboard would.
+    ''' </summary>
+    Protected Shared Sub Raise(ByVal Target As Control, ByVal OnEvent As String, ByVal Args As EventArgs)
+        Target.GetType().GetMethod(OnEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {Args})
+    End Sub
+
     Protected Function Listed() As String()
         Return Find(Of ListBox)("lbCurrentlyPinnedItems").Items.Cast(Of Object)().Select(Function(Item) Item.ToString()).ToArray()
     End Function
