@@ -9,11 +9,12 @@ Module WScript
         Dim Script As String = IO.File.ReadAllText(Args(0))
         Dim Folder As String = Regex.Match(Script, "\.Namespace\(""(.*)""\)").Groups(1).Value
         Dim Name As String = Regex.Match(Script, "\.ParseName\(""(.*)""\)").Groups(1).Value
+        Dim Item As String = IO.Path.Combine(Folder, Name)
         Dim Verb As String = Regex.Match(Script, "\) = ""(.*)"" Then").Groups(1).Value
         Dim TaskBar As String = IO.Path.Combine(Environment.GetEnvironmentVariable("AppData"), "Microsoft", "Internet Explorer", "Quick Launch", "User Pinned", "TaskBar")
-        If Not IO.File.Exists(IO.Path.Combine(Folder, Name)) Then Return
+        If Not IO.File.Exists(Item) Then Return
         If Verb = "Pin to Taskbar" Then
-            IO.File.Copy(IO.Path.Combine(Folder, Name), IO.Path.Combine(TaskBar, Name), True)
+            IO.File.Copy(Item, IO.Path.Combine(TaskBar, Name), True)
         ElseIf Verb = "Unpin from Taskbar" Then
             IO.File.Delete(IO.Path.Combine(TaskBar, Name))
         End If
