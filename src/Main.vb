@@ -7,8 +7,8 @@ Imports System.IO
 Public Class Main
     ''' <summary>
     ''' Each pinned name leaves "Run-&lt;Name&gt;.exe", "&lt;Name&gt;.lnk" and a "Pin-"/"UnPin-"
-    ''' script here. Name is used verbatim in these file names, so characters not allowed in file
-    ''' names make the writes fail.
+    ''' script here. Name is used verbatim in these file names, so Add Item refuses a name with a
+    ''' character not allowed in file names.
     ''' </summary>
     Dim PD As String = Environment.GetEnvironmentVariable("windir") & "\W7TIP\" 'Pin Directory
     ''' <summary>
@@ -534,6 +534,9 @@ Next"
         ' InputBox returns an empty string on Cancel, so Cancel also shows this message.
         If Name = Nothing Or Name = "" Then
             MsgBox("Please enter the name of the item!", MsgBoxStyle.Critical, "Error!")
+        ' PD and D are joined with "\", so it is refused too, whatever the system's own rules.
+        ElseIf Name.IndexOfAny(IO.Path.GetInvalidFileNameChars()) >= 0 Or Name.Contains("\") Then
+            MsgBox("The name of the item contains a character that is not allowed in file names! Please enter a different name.", MsgBoxStyle.Critical, "Error!")
         Else
             ' Duplicates are refused only against shortcuts already in D.
             If Check(Name) = True Then
@@ -580,8 +583,10 @@ Next"
         Reload()
     End Sub
     Private Sub lbCurrentlyPinnedItems_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbCurrentlyPinnedItems.MouseDoubleClick
-        ' Opens the pinned shortcut itself from D by its file name.
-        Process.Start("explorer.exe", """" & D & lbCurrentlyPinnedItems.SelectedItem.ToString() & """")
+        ' Opens the pinned shortcut itself from D by its file name; with nothing selected, nothing.
+        If lbCurrentlyPinnedItems.SelectedItem IsNot Nothing Then
+            Process.Start("explorer.exe", """" & D & lbCurrentlyPinnedItems.SelectedItem.ToString() & """")
+        End If
     End Sub
     Private Sub lllDev_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lllDev.LinkClicked
         Process.Start("explorer.exe", "http://www.lantevan.com/")

@@ -37,11 +37,13 @@ Public Class PinTests
     End Sub
 
     <Fact>
-    Public Sub AddItemRefusesAnEmptyNameAndOneAlreadyPinned()
+    Public Sub AddItemRefusesAnEmptyNameAFileNameItCantHoldAndOneAlreadyPinned()
         File.WriteAllText(Path.Combine(D, "Work.lnk"), "pinned before")
         Open()
         Fill(Root, "shell32.dll", "3")
         Assert.Equal({"Error!"}, Answering("", AddressOf Find(Of Button)("bAddItem").PerformClick))
+        Assert.Equal({"Error!"}, Answering("AC/DC", AddressOf Find(Of Button)("bAddItem").PerformClick))
+        Assert.True(Form.TopMost)
         Assert.Equal({"Error!"}, Answering("Work", AddressOf Find(Of Button)("bAddItem").PerformClick))
         Assert.Equal({"Work.lnk"}, Listed())
         Assert.Equal("pinned before", File.ReadAllText(Path.Combine(D, "Work.lnk")))
