@@ -534,7 +534,7 @@ Next"
         ' InputBox returns an empty string on Cancel, so Cancel also shows this message.
         If Name = Nothing Or Name = "" Then
             MsgBox("Please enter the name of the item!", MsgBoxStyle.Critical, "Error!")
-        ' PD and D are joined with "\", so it is refused too, whatever the system's own rules.
+        ' PD and D are joined with "\", so a "\" in the name is refused too, whatever the system.
         ElseIf Name.IndexOfAny(IO.Path.GetInvalidFileNameChars()) >= 0 Or Name.Contains("\") Then
             MsgBox("The name of the item contains a character that is not allowed in file names! Please enter a different name.", MsgBoxStyle.Critical, "Error!")
         Else
