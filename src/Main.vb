@@ -563,7 +563,7 @@ Next"
         End If
         OFD.Filter = "Icons|*.exe;*.ico"
     End Sub
-    Private Sub tbIconNo_TextChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbIconNo.KeyPress
+    Private Sub tbIconNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbIconNo.KeyPress
         ' Only the keys 0 to 9 (codes 48 to 57) and Backspace (code 8) reach the box.
         If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
             If Not Asc(e.KeyChar) = 8 Then
