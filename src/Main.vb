@@ -1,8 +1,8 @@
 Imports System.IO
 ''' <summary>
-''' Main form. A pin counts as present when a shortcut named "&lt;Name&gt;.lnk" exists in D, so the
-''' checkboxes, the list and the duplicate check all derive from that folder rather than from state
-''' held here.
+''' Main form. A pin counts as present when a shortcut named "&lt;Name&gt;.lnk" exists in
+''' TaskBarDirectory, so the checkboxes, the list and the duplicate check all derive from that
+''' folder rather than from state held here.
 ''' </summary>
 Public Class Main
     ''' <summary>
@@ -10,12 +10,12 @@ Public Class Main
     ''' script here. Name is used verbatim in these file names, so Add Item refuses a name with a
     ''' character not allowed in file names.
     ''' </summary>
-    Dim PD As String = Environment.GetEnvironmentVariable("windir") & "\W7TIP\" 'Pin Directory
+    Dim PinDirectory As String = Environment.GetEnvironmentVariable("windir") & "\W7TIP\"
     ''' <summary>
     ''' The taskbar keeps its pinned shortcuts in this folder. Pin state is read here, never from
-    ''' PD.
+    ''' PinDirectory.
     ''' </summary>
-    Dim D As String = Environment.GetEnvironmentVariable("AppData") & "\Microsoft\Internet Explorer\Quick Launch\User Pinned\TaskBar\"
+    Dim TaskBarDirectory As String = Environment.GetEnvironmentVariable("AppData") & "\Microsoft\Internet Explorer\Quick Launch\User Pinned\TaskBar\"
     ''' <summary>
     ''' Template for String.Format: {0} is the folder, {1} the shortcut name without ".lnk", {2} the
     ''' verb's display text. "&amp;" is stripped from verb names because menu text carries
@@ -42,29 +42,30 @@ Next"
     ''' existing files.
     ''' </summary>
     Sub Pin(ByVal Name As String, ByVal IconLocation As String, ByVal IconNo As Integer, ByVal Path As String)
-        My.Computer.FileSystem.WriteAllBytes(PD & "Run-" & Name & ".exe", My.Resources.Run, False) 'Write the exe file
-        Me.Shortcut = WSShell.CreateShortcut(PD & Name & ".lnk")
+        My.Computer.FileSystem.WriteAllBytes(PinDirectory & "Run-" & Name & ".exe", My.Resources.Run, False) 'Write the exe file
+        Me.Shortcut = WSShell.CreateShortcut(PinDirectory & Name & ".lnk")
         ' Shell icon syntax is "file,index", e.g. "imageres.dll,104".
         Me.Shortcut.IconLocation = IconLocation & "," & IconNo
-        Me.Shortcut.TargetPath = PD & "Run-" & Name & ".exe"
+        Me.Shortcut.TargetPath = PinDirectory & "Run-" & Name & ".exe"
         ' Path goes to the exe as one quoted argument, so spaces inside it survive.
         Me.Shortcut.Arguments = """" & Path & """"
         Me.Shortcut.Save()
-        ' ASCII encoding turns any non-ASCII character in PD or Name into "?", and the script then
-        ' looks for a shortcut that does not exist.
-        My.Computer.FileSystem.WriteAllText(PD & "Pin-" & Name & ".vbs", String.Format(Script, PD, Name, "Pin to Taskbar"), False, System.Text.Encoding.ASCII)
+        ' ASCII encoding turns any non-ASCII character in PinDirectory or Name into "?", and the
+        ' script then looks for a shortcut that does not exist.
+        My.Computer.FileSystem.WriteAllText(PinDirectory & "Pin-" & Name & ".vbs", String.Format(Script, PinDirectory, Name, "Pin to Taskbar"), False, System.Text.Encoding.ASCII)
         ' Process.Start returns as soon as the script is launched. The sleep gives it time to
-        ' finish before Reload reads D; if it takes longer, the list stays stale until the next
-        ' Reload.
-        Process.Start("wscript.exe", """" & PD & "Pin-" & Name & ".vbs""")
+        ' finish before Reload reads TaskBarDirectory; if it takes longer, the list stays stale
+        ' until the next Reload.
+        Process.Start("wscript.exe", """" & PinDirectory & "Pin-" & Name & ".vbs""")
         System.Threading.Thread.Sleep(1000)
         Reload()
     End Sub
     Sub UnPin(ByVal Name As String)
-        ' Unpinning runs the verb on the shortcut in D, the taskbar's copy, while pinning runs it
-        ' on the one in PD. The files in PD are not removed here.
-        My.Computer.FileSystem.WriteAllText(PD & "UnPin-" & Name & ".vbs", String.Format(Script, Me.D, Name, "Unpin from Taskbar"), False, System.Text.Encoding.ASCII)
-        Process.Start("wscript.exe", """" & PD & "UnPin-" & Name & ".vbs""")
+        ' Unpinning runs the verb on the shortcut in TaskBarDirectory, the taskbar's copy, while
+        ' pinning runs it on the one in PinDirectory. The files in PinDirectory are not removed
+        ' here.
+        My.Computer.FileSystem.WriteAllText(PinDirectory & "UnPin-" & Name & ".vbs", String.Format(Script, Me.TaskBarDirectory, Name, "Unpin from Taskbar"), False, System.Text.Encoding.ASCII)
+        Process.Start("wscript.exe", """" & PinDirectory & "UnPin-" & Name & ".vbs""")
         System.Threading.Thread.Sleep(1000)
         Reload()
     End Sub
@@ -75,7 +76,7 @@ Next"
     Sub Reload() Handles tbPath.TextChanged, tbIcon.TextChanged, tbIconNo.TextChanged
         ' Rebinding on every call picks up shortcuts added or removed outside this program. The
         ' code treats each item's text as the bare file name, e.g. "Music.lnk".
-        lbCurrentlyPinnedItems.DataSource = Array.ConvertAll(New IO.DirectoryInfo(D).GetFileSystemInfos("*.lnk"), Function(Item) Item.Name)
+        lbCurrentlyPinnedItems.DataSource = Array.ConvertAll(New IO.DirectoryInfo(TaskBarDirectory).GetFileSystemInfos("*.lnk"), Function(Item) Item.Name)
         If lbCurrentlyPinnedItems.Items.Count = 0 Then
             bUnpinItem.Enabled = False
         Else
@@ -89,10 +90,11 @@ Next"
         End If
     End Sub
     ''' <summary>
-    ''' True only if "&lt;Name&gt;.lnk" exists in D. Case follows the file system's rules.
+    ''' True only if "&lt;Name&gt;.lnk" exists in TaskBarDirectory. Case follows the file system's
+    ''' rules.
     ''' </summary>
     Function Check(ByVal Name As String) As Boolean
-        Return My.Computer.FileSystem.FileExists(D & Name & ".lnk")
+        Return My.Computer.FileSystem.FileExists(TaskBarDirectory & Name & ".lnk")
     End Function
     ''' <summary>
     ''' Changing a box's state here raises that box's CheckedChanged handler. A box that flips
@@ -267,12 +269,12 @@ Next"
         End If
     End Sub
     ''' <summary>
-    ''' PD must exist before Pin writes into it. CreateDirectory does nothing if the folder is
-    ''' already there.
+    ''' PinDirectory must exist before Pin writes into it. CreateDirectory does nothing if the
+    ''' folder is already there.
     ''' </summary>
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CheckBoxes runs before Reload so the list reflects any pin its handlers may trigger.
-        My.Computer.FileSystem.CreateDirectory(PD)
+        My.Computer.FileSystem.CreateDirectory(PinDirectory)
         CheckBoxes()
         Reload()
     End Sub
@@ -534,11 +536,12 @@ Next"
         ' InputBox returns an empty string on Cancel, so Cancel also shows this message.
         If Name = Nothing Or Name = "" Then
             MsgBox("Please enter the name of the item!", MsgBoxStyle.Critical, "Error!")
-        ' PD and D are joined with "\", so a "\" in the name is refused too, whatever the system.
+        ' PinDirectory and TaskBarDirectory are joined with "\", so a "\" in the name is refused
+        ' too, whatever the system.
         ElseIf Name.IndexOfAny(IO.Path.GetInvalidFileNameChars()) >= 0 Or Name.Contains("\") Then
             MsgBox("The name of the item contains a character that is not allowed in file names! Please enter a different name.", MsgBoxStyle.Critical, "Error!")
         Else
-            ' Duplicates are refused only against shortcuts already in D.
+            ' Duplicates are refused only against shortcuts already in TaskBarDirectory.
             If Check(Name) = True Then
                 MsgBox("An item with that name already exists! Please enter a different name.", MsgBoxStyle.Critical, "Error!")
             Else
@@ -583,9 +586,10 @@ Next"
         Reload()
     End Sub
     Private Sub lbCurrentlyPinnedItems_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbCurrentlyPinnedItems.MouseDoubleClick
-        ' Opens the pinned shortcut itself from D by its file name; with nothing selected, nothing.
+        ' Opens the pinned shortcut itself from TaskBarDirectory by its file name; with nothing
+        ' selected, nothing.
         If lbCurrentlyPinnedItems.SelectedItem IsNot Nothing Then
-            Process.Start("explorer.exe", """" & D & lbCurrentlyPinnedItems.SelectedItem.ToString() & """")
+            Process.Start("explorer.exe", """" & TaskBarDirectory & lbCurrentlyPinnedItems.SelectedItem.ToString() & """")
         End If
     End Sub
     Private Sub lllDev_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lllDev.LinkClicked

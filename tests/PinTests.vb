@@ -2,28 +2,28 @@ Public Class PinTests
     Inherits Windows
 
     Private Function Shortcut(ByVal Name As String) As String()
-        Return File.ReadAllLines(Path.Combine(PD, Name & ".lnk"))
+        Return File.ReadAllLines(Path.Combine(PinDirectory, Name & ".lnk"))
     End Function
 
     <Fact>
     Public Sub TickingAPredefinedBoxPinsIt()
         Open()
         Find(Of CheckBox)("cbRecycleBin").Checked = True
-        Assert.True(File.Exists(Path.Combine(D, "Recycle Bin.lnk")))
+        Assert.True(File.Exists(Path.Combine(TaskBarDirectory, "Recycle Bin.lnk")))
         Assert.Equal({"Recycle Bin.lnk"}, Listed())
         Dim Windir As String = Environment.GetEnvironmentVariable("windir")
         Assert.Equal({"TargetPath=" & Windir & "\W7TIP\Run-Recycle Bin.exe", "Arguments=""shell:RecycleBinFolder""", "IconLocation=imageres.dll,50"}, Shortcut("Recycle Bin"))
-        Assert.True(File.Exists(Path.Combine(PD, "Run-Recycle Bin.exe")))
+        Assert.True(File.Exists(Path.Combine(PinDirectory, "Run-Recycle Bin.exe")))
     End Sub
 
     <Fact>
     Public Sub ClearingABoxUnpinsIt()
-        File.WriteAllText(Path.Combine(D, "Computer.lnk"), "")
+        File.WriteAllText(Path.Combine(TaskBarDirectory, "Computer.lnk"), "")
         Open()
         Dim Box = Find(Of CheckBox)("cbComputer")
         Assert.True(Box.Checked)
         Box.Checked = False
-        Assert.False(File.Exists(Path.Combine(D, "Computer.lnk")))
+        Assert.False(File.Exists(Path.Combine(TaskBarDirectory, "Computer.lnk")))
         Assert.Empty(Listed())
     End Sub
 
@@ -38,7 +38,7 @@ Public Class PinTests
 
     <Fact>
     Public Sub AddItemRefusesAnEmptyNameAFileNameItCantHoldAndOneAlreadyPinned()
-        File.WriteAllText(Path.Combine(D, "Work.lnk"), "pinned before")
+        File.WriteAllText(Path.Combine(TaskBarDirectory, "Work.lnk"), "pinned before")
         Open()
         Fill(Root, "shell32.dll", "3")
         Assert.Equal({"Error!"}, Answering("", AddressOf Find(Of Button)("bAddItem").PerformClick))
@@ -46,8 +46,8 @@ Public Class PinTests
         Assert.True(Form.TopMost)
         Assert.Equal({"Error!"}, Answering("Work", AddressOf Find(Of Button)("bAddItem").PerformClick))
         Assert.Equal({"Work.lnk"}, Listed())
-        Assert.Equal("pinned before", File.ReadAllText(Path.Combine(D, "Work.lnk")))
-        Assert.False(File.Exists(Path.Combine(PD, "Work.lnk")))
+        Assert.Equal("pinned before", File.ReadAllText(Path.Combine(TaskBarDirectory, "Work.lnk")))
+        Assert.False(File.Exists(Path.Combine(PinDirectory, "Work.lnk")))
     End Sub
 
     <Fact>
@@ -76,20 +76,20 @@ Public Class PinTests
 
     <Fact>
     Public Sub UnpinItemUnpinsTheSelectedItemAndClearsItsBox()
-        File.WriteAllText(Path.Combine(D, "Music.lnk"), "")
-        File.WriteAllText(Path.Combine(D, "Notes.lnk"), "")
+        File.WriteAllText(Path.Combine(TaskBarDirectory, "Music.lnk"), "")
+        File.WriteAllText(Path.Combine(TaskBarDirectory, "Notes.lnk"), "")
         Open()
         Dim List = Find(Of ListBox)("lbCurrentlyPinnedItems")
         List.SelectedItem = "Music.lnk"
         Find(Of Button)("bUnpinItem").PerformClick()
         Assert.Equal({"Notes.lnk"}, Listed())
-        Assert.False(File.Exists(Path.Combine(D, "Music.lnk")))
+        Assert.False(File.Exists(Path.Combine(TaskBarDirectory, "Music.lnk")))
         Assert.False(Find(Of CheckBox)("cbMusic").Checked)
     End Sub
 
     <Fact>
     Public Sub UnpinItemWithNothingSelectedChangesNothing()
-        File.WriteAllText(Path.Combine(D, "Notes.lnk"), "")
+        File.WriteAllText(Path.Combine(TaskBarDirectory, "Notes.lnk"), "")
         Open()
         Find(Of ListBox)("lbCurrentlyPinnedItems").SelectedIndex = -1
         Assert.Empty(Answering("", AddressOf Find(Of Button)("bUnpinItem").PerformClick))

@@ -8,13 +8,13 @@ Public MustInherit Class Windows
     Implements IDisposable
     Protected ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "w7tip-" & Guid.NewGuid().ToString("N"))
     ''' <summary>The taskbar's folder.</summary>
-    Protected ReadOnly D As String = Path.Combine(Root, "AppData", "Microsoft", "Internet Explorer", "Quick Launch", "User Pinned", "TaskBar")
+    Protected ReadOnly TaskBarDirectory As String = Path.Combine(Root, "AppData", "Microsoft", "Internet Explorer", "Quick Launch", "User Pinned", "TaskBar")
     ''' <summary>The program's own folder.</summary>
-    Protected ReadOnly PD As String = Path.Combine(Root, "Windows", "W7TIP")
+    Protected ReadOnly PinDirectory As String = Path.Combine(Root, "Windows", "W7TIP")
     Protected Form As Main
 
     Protected Sub New()
-        Directory.CreateDirectory(D)
+        Directory.CreateDirectory(TaskBarDirectory)
         Environment.SetEnvironmentVariable("windir", Path.Combine(Root, "Windows"))
         Environment.SetEnvironmentVariable("AppData", Path.Combine(Root, "AppData"))
     End Sub
